@@ -28,7 +28,7 @@ Partial Class SplashScreen
         ' 
         AutoScaleDimensions = New SizeF(6F, 13F)
         AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        BackColor = Color.FromArgb(CByte(7), CByte(7), CByte(7))
+        BackColor = Color.FromArgb(7, 7, 7)
         BackgroundImage = My.Resources.Resources.Splash_Screen
         BackgroundImageLayout = ImageLayout.Zoom
         ClientSize = New Size(741, 394)
